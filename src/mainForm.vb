@@ -168,9 +168,8 @@ Public Class mainForm
                         Dim ficheiros As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(FolderBrowserDialog1.SelectedPath)
                         For Each ficheiroString As String In ficheiros
                             Dim ficheiro As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(ficheiroString)
-                            ' This matches the filter against the whole name, extension included.
-                            ' The listing matches only the text before the first dot.
-                            If ficheiro.Name.ToLower.Contains(TextBox1.Text.ToLower) Then
+                            ' Like the listing, this matches only the text before the first dot.
+                            If ficheiro.Name.Split(".")(0).ToLower.Contains(TextBox1.Text.ToLower) Then
                                 Dim originalName As String = ficheiro.Name
                                 Dim extensao = ficheiro.Extension
                                 indiceFormatado = (P.ToString.PadLeft(zero, "0"))
@@ -192,9 +191,8 @@ Public Class mainForm
                     Dim ficheiros As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(FolderBrowserDialog1.SelectedPath)
                     For Each ficheiroString As String In ficheiros
                         Dim ficheiro As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(ficheiroString)
-                        ' This is an exact, case-sensitive comparison with the chosen extension.
-                        ' The listing uses Contains instead.
-                        If ficheiro.Extension = CombDeExt.SelectedItem.ToString Then
+                        ' Like the listing, Contains lets ".htm" also match ".html".
+                        If ficheiro.Extension.Contains(CombDeExt.SelectedItem.ToString) Then
                             If TextBox1.Text.Trim = String.Empty Then
                                 Dim originalName As String = ficheiro.Name
                                 indiceFormatado = (P.ToString.PadLeft(zero, "0"))
@@ -209,7 +207,7 @@ Public Class mainForm
                                 P += 1
                                 KryptonListBox1.Items.Add(mensagem)
                             Else
-                                If ficheiro.Name.ToLower.Contains(TextBox1.Text.ToLower) Then
+                                If ficheiro.Name.Split(".")(0).ToLower.Contains(TextBox1.Text.ToLower) Then
                                     Dim originalName As String = ficheiro.Name
                                     indiceFormatado = (P.ToString.PadLeft(zero, "0"))
                                     Dim extensao = ficheiro.Extension
