@@ -7,7 +7,6 @@ End Enum
 
 Public Enum HeaderStyle
     Primary
-    Secondary
 End Enum
 
 Public Enum PaletteBackStyle
@@ -80,7 +79,7 @@ Public Class KryptonHeaderGroup
     Public ReadOnly Property ValuesPrimary As New HeaderValues
     Public ReadOnly Property ValuesSecondary As New HeaderValues
     Public Property GroupBackStyle As PaletteBackStyle
-    Public Property HeaderStyleSecondary As HeaderStyle = HeaderStyle.Secondary
+    Public Property HeaderStyleSecondary As HeaderStyle
     Public Sub New()
         SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
         Controls.Add(Panel)
