@@ -141,12 +141,12 @@ Public Class MainFormTests
         For i As Integer = 0 To filters.Length - 1
             form.CombDeExt.SelectedItem = filters(i)(0)
             form.TextBox1.Text = filters(i)(1)
-            Dim others As String() = FilesOnDisk().Except(Listed()).ToArray()
-            Dim selected As Integer = Listed().Length
+            Dim selected As String() = Listed()
+            Dim others As String() = FilesOnDisk().Except(selected).ToArray()
             Dim name As String = "novo" & i & "-"
             form.Nometxt.Text = name
             Dismissing(AddressOf form.iniciarbtn.PerformClick)
-            Assert.Equal(selected, form.KryptonListBox1.Items.Count)
+            Assert.Equal(selected.Length, form.KryptonListBox1.Items.Count)
             Assert.Equal(others, FilesOnDisk().Where(Function(n) Not n.StartsWith(name)))
         Next
     End Sub
