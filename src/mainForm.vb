@@ -125,6 +125,7 @@ Public Class mainForm
             zero = 5
         End If
         Dim i As Integer = 0
+        Dim adiados As New Dictionary(Of String, String)
         KryptonListBox1.Items.Clear()
         Try
             ' Both checks run before any file is touched.
@@ -150,13 +151,14 @@ Public Class mainForm
                             indiceFormatado = (P.ToString.PadLeft(zero, "0"))
                             If checkSeparador.Checked = True Then
                                 ' RenameFile takes only the new file name, so the file stays in
-                                ' its folder. If it throws, for example because the target name
-                                ' already exists, the catch below ends the whole pass. Files
-                                ' renamed before that point keep their new names.
-                                My.Computer.FileSystem.RenameFile(ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
+                                ' its folder. A name that another file still holds is given at the
+                                ' end of the pass. If a rename throws, the catch below ends the
+                                ' whole pass. Files renamed before that point keep their new names,
+                                ' and those still waiting for theirs keep a name starting with "~".
+                                renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
                                 mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado & extensao.ToString
                             Else
-                                My.Computer.FileSystem.RenameFile(ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
+                                renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
                                 mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao.ToString
                             End If
                             P += 1
@@ -174,10 +176,10 @@ Public Class mainForm
                                 Dim extensao = ficheiro.Extension
                                 indiceFormatado = (P.ToString.PadLeft(zero, "0"))
                                 If checkSeparador.Checked = True Then
-                                    My.Computer.FileSystem.RenameFile(ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
+                                    renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
                                     mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString
                                 Else
-                                    My.Computer.FileSystem.RenameFile(ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
+                                    renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
                                     mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao.ToString
                                 End If
                                 P += 1
@@ -198,10 +200,10 @@ Public Class mainForm
                                 indiceFormatado = (P.ToString.PadLeft(zero, "0"))
                                 Dim extensao = ficheiro.Extension
                                 If checkSeparador.Checked = True Then
-                                    My.Computer.FileSystem.RenameFile(ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
+                                    renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
                                     mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString
                                 Else
-                                    My.Computer.FileSystem.RenameFile(ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
+                                    renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
                                     mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado.ToString & extensao.ToString
                                 End If
                                 P += 1
@@ -212,10 +214,10 @@ Public Class mainForm
                                     indiceFormatado = (P.ToString.PadLeft(zero, "0"))
                                     Dim extensao = ficheiro.Extension
                                     If checkSeparador.Checked = True Then
-                                        My.Computer.FileSystem.RenameFile(ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
+                                        renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
                                         mensagem = "O arquivo " & originalName.ToString & "      foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString
                                     Else
-                                        My.Computer.FileSystem.RenameFile(ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
+                                        renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
                                         mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado.ToString & extensao.ToString
                                     End If
                                     P += 1
@@ -226,6 +228,9 @@ Public Class mainForm
                         End If
                     Next
                 End If
+                For Each adiado As KeyValuePair(Of String, String) In adiados
+                    My.Computer.FileSystem.RenameFile(adiado.Key, adiado.Value)
+                Next
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -237,6 +242,20 @@ Public Class mainForm
         ' Only successful renames add a message, so this count excludes files that were skipped or
         ' that failed.
         MsgBox("Foram Renomeados " & KryptonListBox1.Items.Count.ToString & " arquivos!", MsgBoxStyle.Information, "Auto Renomeador de Arquivos")
+    End Sub
+    ''' <summary>
+    ''' Renames a file of the pass. Where another file still holds the new name, the file takes a
+    ''' temporary name and goes into adiados, to get the new name once the pass has freed it.
+    ''' </summary>
+    Private Sub renomear(ByVal adiados As Dictionary(Of String, String), ByVal ficheiro As String, ByVal novoNome As String)
+        Dim pasta As String = IO.Path.GetDirectoryName(ficheiro)
+        If My.Computer.FileSystem.FileExists(IO.Path.Combine(pasta, novoNome)) Then
+            Dim temporario As String = "~" & IO.Path.GetFileName(ficheiro)
+            My.Computer.FileSystem.RenameFile(ficheiro, temporario)
+            adiados.Add(IO.Path.Combine(pasta, temporario), novoNome)
+        Else
+            My.Computer.FileSystem.RenameFile(ficheiro, novoNome)
+        End If
     End Sub
     Private Sub KryptonLinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonLinkLabel1.LinkClicked
         Process.Start("http://www.portal.example/")

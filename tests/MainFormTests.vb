@@ -129,6 +129,10 @@ Public Class MainFormTests
         Assert.Equal(Enumerable.Range(1, 10).Select(Function(n) "ferias_" & n.ToString("00") & ".jpg"), FilesOnDisk())
         Assert.Equal(10, form.KryptonListBox1.Items.Count)
         Assert.Equal(FilesOnDisk(), Listed())
+        ' A second pass on the same names, one number higher, takes names that later files still hold.
+        form.indicetxt.Value = 2
+        Dismissing(AddressOf form.iniciarbtn.PerformClick)
+        Assert.Equal(Enumerable.Range(2, 10).Select(Function(n) "ferias_" & n.ToString("00") & ".jpg"), FilesOnDisk())
     End Sub
 
     ''' <summary>Iniciar renames exactly the files that the list selects, by the list's name and type rules.</summary>
