@@ -24,38 +24,34 @@ Public Class mainForm
         If abrir = True Then
             FolderBrowserDialog1.ShowDialog()
         End If
-        If True Then
-            ' ShowDialog's result is not checked. Cancelling keeps the previously selected path,
-            ' which is then scanned again. Nothing happens only while no folder has ever been
-            ' chosen.
-            If FolderBrowserDialog1.SelectedPath.Trim <> String.Empty Then
-                Cursor.Current = Cursors.AppStarting
-                CombDeExt.Items.Clear()
-                CombDeExt.Items.Add("Todos")
-                arquivosoriginaislist.Items.Clear()
-                dirtxt.Text = FolderBrowserDialog1.SelectedPath.ToString
-                ficheirosOriginais.Clear()
-                Dim dinfo As System.IO.DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(FolderBrowserDialog1.SelectedPath)
-                Dim fInfo As System.IO.FileInfo() = dinfo.GetFiles()
-                Dim arquivos As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(FolderBrowserDialog1.SelectedPath)
-                For Each arquivostr As String In arquivos
-                    Dim arquivo As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(arquivostr)
-                    ficheirosOriginais.Add(arquivo.Name)
-                    ' Each distinct extension is added once, compared case-sensitively. A file
-                    ' with no extension adds an empty entry.
-                    If CombDeExt.Items.Contains(arquivo.Extension.ToString) = False Then
-                        CombDeExt.Items.Add(arquivo.Extension.ToString)
-                    End If
-                Next
-                ' This shows the total number of files in the folder, ignoring the filters.
-                NumeroLabel.Text = fInfo.Count.ToString
-                ' Changing the selection raises SelectedIndexChanged, which fills the list before
-                ' the call below fills it again.
-                CombDeExt.SelectedItem = "Todos"
-                popular_lista_original()
-            End If
-        Else
-            Return ' Se continuar pode ser exibida a lista antiga           
+        ' ShowDialog's result is not checked. Cancelling keeps the previously selected path,
+        ' which is then scanned again. Nothing happens only while no folder has ever been
+        ' chosen.
+        If FolderBrowserDialog1.SelectedPath.Trim <> String.Empty Then
+            Cursor.Current = Cursors.AppStarting
+            CombDeExt.Items.Clear()
+            CombDeExt.Items.Add("Todos")
+            arquivosoriginaislist.Items.Clear()
+            dirtxt.Text = FolderBrowserDialog1.SelectedPath.ToString
+            ficheirosOriginais.Clear()
+            Dim dinfo As System.IO.DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(FolderBrowserDialog1.SelectedPath)
+            Dim fInfo As System.IO.FileInfo() = dinfo.GetFiles()
+            Dim arquivos As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(FolderBrowserDialog1.SelectedPath)
+            For Each arquivostr As String In arquivos
+                Dim arquivo As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(arquivostr)
+                ficheirosOriginais.Add(arquivo.Name)
+                ' Each distinct extension is added once, compared case-sensitively. A file
+                ' with no extension adds an empty entry.
+                If CombDeExt.Items.Contains(arquivo.Extension.ToString) = False Then
+                    CombDeExt.Items.Add(arquivo.Extension.ToString)
+                End If
+            Next
+            ' This shows the total number of files in the folder, ignoring the filters.
+            NumeroLabel.Text = fInfo.Count.ToString
+            ' Changing the selection raises SelectedIndexChanged, which fills the list before
+            ' the call below fills it again.
+            CombDeExt.SelectedItem = "Todos"
+            popular_lista_original()
         End If
         Cursor.Current = Cursors.Default
     End Sub
