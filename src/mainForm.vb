@@ -34,8 +34,6 @@ Public Class mainForm
             arquivosoriginaislist.Items.Clear()
             dirtxt.Text = FolderBrowserDialog1.SelectedPath.ToString
             ficheirosOriginais.Clear()
-            Dim dinfo As System.IO.DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(FolderBrowserDialog1.SelectedPath)
-            Dim fInfo As System.IO.FileInfo() = dinfo.GetFiles()
             Dim arquivos As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(FolderBrowserDialog1.SelectedPath)
             For Each arquivostr As String In arquivos
                 Dim arquivo As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(arquivostr)
@@ -47,7 +45,7 @@ Public Class mainForm
                 End If
             Next
             ' This shows the total number of files in the folder, ignoring the filters.
-            NumeroLabel.Text = fInfo.Count.ToString
+            NumeroLabel.Text = arquivos.Count.ToString
             ' Changing the selection raises SelectedIndexChanged, which fills the list before
             ' the call below fills it again.
             CombDeExt.SelectedItem = "Todos"
@@ -120,7 +118,6 @@ Public Class mainForm
         ElseIf num_ficheiros >= 10000 And num_ficheiros <= 99999 Then
             zero = 5
         End If
-        Dim i As Integer = 0
         Dim adiados As New Dictionary(Of String, String)
         KryptonListBox1.Items.Clear()
         Try
@@ -158,7 +155,6 @@ Public Class mainForm
                                 mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao.ToString
                             End If
                             P += 1
-                            i = i + 1
                             KryptonListBox1.Items.Add(mensagem)
                         Next
                     Else
@@ -179,7 +175,6 @@ Public Class mainForm
                                     mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao.ToString
                                 End If
                                 P += 1
-                                i = i + 1
                                 KryptonListBox1.Items.Add(mensagem)
                             End If
                         Next
@@ -217,7 +212,6 @@ Public Class mainForm
                                         mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado.ToString & extensao.ToString
                                     End If
                                     P += 1
-                                    i = i + 1
                                     KryptonListBox1.Items.Add(mensagem)
                                 End If
                             End If
