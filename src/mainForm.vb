@@ -99,7 +99,7 @@ Public Class mainForm
         ' Renames every file that passes the current filters, giving each the base name, an
         ' optional separator and a zero-padded running number. The folder is read again here; the
         ' listed items are not used. Files are numbered in the order GetFiles returns them.
-        Dim P As Decimal = indicetxt.Value
+        Dim indice As Decimal = indicetxt.Value
         ' The padding width comes from the count of files the filters currently select, not from
         ' the total. Changing a filter can therefore change the width.
         Dim num_ficheiros As Double = Val(numeroArquivosSelecionados.Text)
@@ -139,9 +139,9 @@ Public Class mainForm
                             Dim ficheiro As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(ficheiroString)
                             Dim originalName As String = ficheiro.Name
                             Dim extensao = ficheiro.Extension
-                            ' Starting at 1 with 12 files gives "01" to "12". P grows by one only
+                            ' Starting at 1 with 12 files gives "01" to "12". indice grows by one only
                             ' when a file is actually renamed.
-                            indiceFormatado = (P.ToString.PadLeft(zero, "0"))
+                            indiceFormatado = (indice.ToString.PadLeft(zero, "0"))
                             If checkSeparador.Checked = True Then
                                 ' RenameFile takes only the new file name, so the file stays in
                                 ' its folder. A name that another file still holds is given at the
@@ -154,7 +154,7 @@ Public Class mainForm
                                 renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
                                 mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao.ToString
                             End If
-                            P += 1
+                            indice += 1
                             KryptonListBox1.Items.Add(mensagem)
                         Next
                     Else
@@ -166,7 +166,7 @@ Public Class mainForm
                             If ficheiro.Name.Split(".")(0).ToLower.Contains(TextBox1.Text.ToLower) Then
                                 Dim originalName As String = ficheiro.Name
                                 Dim extensao = ficheiro.Extension
-                                indiceFormatado = (P.ToString.PadLeft(zero, "0"))
+                                indiceFormatado = (indice.ToString.PadLeft(zero, "0"))
                                 If checkSeparador.Checked = True Then
                                     renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
                                     mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString
@@ -174,7 +174,7 @@ Public Class mainForm
                                     renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
                                     mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao.ToString
                                 End If
-                                P += 1
+                                indice += 1
                                 KryptonListBox1.Items.Add(mensagem)
                             End If
                         Next
@@ -188,7 +188,7 @@ Public Class mainForm
                         If ficheiro.Extension.Contains(CombDeExt.SelectedItem.ToString) Then
                             If TextBox1.Text.Trim = String.Empty Then
                                 Dim originalName As String = ficheiro.Name
-                                indiceFormatado = (P.ToString.PadLeft(zero, "0"))
+                                indiceFormatado = (indice.ToString.PadLeft(zero, "0"))
                                 Dim extensao = ficheiro.Extension
                                 If checkSeparador.Checked = True Then
                                     renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
@@ -197,12 +197,12 @@ Public Class mainForm
                                     renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
                                     mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado.ToString & extensao.ToString
                                 End If
-                                P += 1
+                                indice += 1
                                 KryptonListBox1.Items.Add(mensagem)
                             Else
                                 If ficheiro.Name.Split(".")(0).ToLower.Contains(TextBox1.Text.ToLower) Then
                                     Dim originalName As String = ficheiro.Name
-                                    indiceFormatado = (P.ToString.PadLeft(zero, "0"))
+                                    indiceFormatado = (indice.ToString.PadLeft(zero, "0"))
                                     Dim extensao = ficheiro.Extension
                                     If checkSeparador.Checked = True Then
                                         renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
@@ -211,7 +211,7 @@ Public Class mainForm
                                         renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
                                         mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado.ToString & extensao.ToString
                                     End If
-                                    P += 1
+                                    indice += 1
                                     KryptonListBox1.Items.Add(mensagem)
                                 End If
                             End If
