@@ -32,7 +32,7 @@ Public Class mainForm
             CombDeExt.Items.Clear()
             CombDeExt.Items.Add("Todos")
             arquivosoriginaislist.Items.Clear()
-            dirtxt.Text = FolderBrowserDialog1.SelectedPath.ToString
+            dirtxt.Text = FolderBrowserDialog1.SelectedPath
             ficheirosOriginais.Clear()
             Dim arquivos As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(FolderBrowserDialog1.SelectedPath)
             For Each arquivostr As String In arquivos
@@ -40,8 +40,8 @@ Public Class mainForm
                 ficheirosOriginais.Add(arquivo.Name)
                 ' Each distinct extension is added once, compared case-sensitively. A file
                 ' with no extension adds an empty entry.
-                If CombDeExt.Items.Contains(arquivo.Extension.ToString) = False Then
-                    CombDeExt.Items.Add(arquivo.Extension.ToString)
+                If CombDeExt.Items.Contains(arquivo.Extension) = False Then
+                    CombDeExt.Items.Add(arquivo.Extension)
                 End If
             Next
             ' This shows the total number of files in the folder, ignoring the filters.
@@ -103,8 +103,8 @@ Public Class mainForm
         ' The padding width comes from the count of files the filters currently select, not from
         ' the total. Changing a filter can therefore change the width.
         Dim num_ficheiros As Double = Val(numeroArquivosSelecionados.Text)
-        Dim zero As Object
-        Dim indiceFormatado As Object
+        Dim zero As Integer
+        Dim indiceFormatado As String
         ' The width is the number of digits in that count, for counts up to 99999. For example, 42
         ' selected files give a width of 2, so a start of 7 becomes "07".
         If num_ficheiros <= 9 Then
@@ -133,7 +133,7 @@ Public Class mainForm
             Else
                 If CombDeExt.SelectedItem.ToString = "Todos" Then
                     If TextBox1.Text.Trim = String.Empty Then
-                        Dim mensagem As Object
+                        Dim mensagem As String
                         Dim ficheiros As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(FolderBrowserDialog1.SelectedPath)
                         For Each ficheiroString As String In ficheiros
                             Dim ficheiro As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(ficheiroString)
@@ -141,24 +141,24 @@ Public Class mainForm
                             Dim extensao = ficheiro.Extension
                             ' Starting at 1 with 12 files gives "01" to "12". indice grows by one only
                             ' when a file is actually renamed.
-                            indiceFormatado = (indice.ToString.PadLeft(zero, "0"))
+                            indiceFormatado = indice.ToString.PadLeft(zero, "0")
                             If checkSeparador.Checked = True Then
                                 ' RenameFile takes only the new file name, so the file stays in
                                 ' its folder. A name that another file still holds is given at the
                                 ' end of the pass. If a rename throws, the catch below ends the
                                 ' whole pass. Files renamed before that point keep their new names,
                                 ' and those still waiting for theirs keep a name starting with "~".
-                                renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
-                                mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado & extensao.ToString
+                                renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado & extensao)
+                                mensagem = "O arquivo " & originalName & "     foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado & extensao
                             Else
-                                renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
-                                mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao.ToString
+                                renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado & extensao)
+                                mensagem = "O arquivo " & originalName & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao
                             End If
                             indice += 1
                             KryptonListBox1.Items.Add(mensagem)
                         Next
                     Else
-                        Dim mensagem As Object
+                        Dim mensagem As String
                         Dim ficheiros As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(FolderBrowserDialog1.SelectedPath)
                         For Each ficheiroString As String In ficheiros
                             Dim ficheiro As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(ficheiroString)
@@ -166,13 +166,13 @@ Public Class mainForm
                             If ficheiro.Name.Split(".")(0).ToLower.Contains(TextBox1.Text.ToLower) Then
                                 Dim originalName As String = ficheiro.Name
                                 Dim extensao = ficheiro.Extension
-                                indiceFormatado = (indice.ToString.PadLeft(zero, "0"))
+                                indiceFormatado = indice.ToString.PadLeft(zero, "0")
                                 If checkSeparador.Checked = True Then
-                                    renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
-                                    mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString
+                                    renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado & extensao)
+                                    mensagem = "O arquivo " & originalName & "     foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado & extensao
                                 Else
-                                    renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
-                                    mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao.ToString
+                                    renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado & extensao)
+                                    mensagem = "O arquivo " & originalName & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao
                                 End If
                                 indice += 1
                                 KryptonListBox1.Items.Add(mensagem)
@@ -180,7 +180,7 @@ Public Class mainForm
                         Next
                     End If
                 Else
-                    Dim mensagem As Object
+                    Dim mensagem As String
                     Dim ficheiros As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(FolderBrowserDialog1.SelectedPath)
                     For Each ficheiroString As String In ficheiros
                         Dim ficheiro As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(ficheiroString)
@@ -188,28 +188,28 @@ Public Class mainForm
                         If ficheiro.Extension.Contains(CombDeExt.SelectedItem.ToString) Then
                             If TextBox1.Text.Trim = String.Empty Then
                                 Dim originalName As String = ficheiro.Name
-                                indiceFormatado = (indice.ToString.PadLeft(zero, "0"))
+                                indiceFormatado = indice.ToString.PadLeft(zero, "0")
                                 Dim extensao = ficheiro.Extension
                                 If checkSeparador.Checked = True Then
-                                    renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
-                                    mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString
+                                    renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado & extensao)
+                                    mensagem = "O arquivo " & originalName & "     foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado & extensao
                                 Else
-                                    renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
-                                    mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado.ToString & extensao.ToString
+                                    renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado & extensao)
+                                    mensagem = "O arquivo " & originalName & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao
                                 End If
                                 indice += 1
                                 KryptonListBox1.Items.Add(mensagem)
                             Else
                                 If ficheiro.Name.Split(".")(0).ToLower.Contains(TextBox1.Text.ToLower) Then
                                     Dim originalName As String = ficheiro.Name
-                                    indiceFormatado = (indice.ToString.PadLeft(zero, "0"))
+                                    indiceFormatado = indice.ToString.PadLeft(zero, "0")
                                     Dim extensao = ficheiro.Extension
                                     If checkSeparador.Checked = True Then
-                                        renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString)
-                                        mensagem = "O arquivo " & originalName.ToString & "      foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado.ToString & extensao.ToString
+                                        renomear(adiados, ficheiroString, Nometxt.Text & TextBox2.Text & indiceFormatado & extensao)
+                                        mensagem = "O arquivo " & originalName & "      foi renomeado para     " & Nometxt.Text & TextBox2.Text & indiceFormatado & extensao
                                     Else
-                                        renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado.ToString & extensao.ToString)
-                                        mensagem = "O arquivo " & originalName.ToString & "     foi renomeado para     " & Nometxt.Text & indiceFormatado.ToString & extensao.ToString
+                                        renomear(adiados, ficheiroString, Nometxt.Text & indiceFormatado & extensao)
+                                        mensagem = "O arquivo " & originalName & "     foi renomeado para     " & Nometxt.Text & indiceFormatado & extensao
                                     End If
                                     indice += 1
                                     KryptonListBox1.Items.Add(mensagem)
